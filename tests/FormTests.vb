@@ -1,5 +1,3 @@
-Imports OfficeCommandbarViewer2019
-
 Public Class FormTests
     ' Job 1: the main window opens as Program.Main opens it; its Load lists the embedded .xml
     ' files without their prefix and hands the tree the four images of Form1.resx.
