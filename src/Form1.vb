@@ -40,6 +40,7 @@ Public Class Form1
         ' Each file gets a new map, so entries for the previous file's nodes are dropped.
         dic = New Dictionary(Of TreeNode, XmlElement)
         Doc.Load(Stream1)
+        Stream1.Close()
         Root_XML = Doc.DocumentElement
         RichTextBox1.Text = ""
         TreeView1.Nodes.Clear()
@@ -55,6 +56,7 @@ Public Class Form1
         Stream1 = GetStream("OfficeCommandbarViewer2019." & ListBox1.Text)
         Reader = New IO.StreamReader(Stream1)
         WebBrowser1.DocumentText = "<?xml version='1.0'?>" & vbNewLine & Reader.ReadToEnd
+        Reader.Close()
 
     End Sub
 
@@ -62,7 +64,7 @@ Public Class Form1
         Dim ReadNode As TreeNode
         Dim NodeName As String
         Dim child As Xml.XmlElement
-        For Each child In CurrentElement.ChildNodes
+        For Each child In CurrentElement.ChildNodes.OfType(Of Xml.XmlElement)()
             ' Label order is Name, then Caption, then the element name.
             If child.HasAttribute("Name") Then
                 NodeName = child.GetAttribute("Name")

@@ -41,7 +41,8 @@ Public Class FormTests
             Assert.NotEqual("", Form.RichTextBox1.Text)
             Form.ListBox1.SelectedItem = "Word.xml"
             Assert.Equal(1, Form.TreeView1.Nodes.Count)
-            Assert.Equal("Standard", Form.TreeView1.Nodes(0).Nodes(0).Text)
+            ' Word.xml's comment is skipped, not loaded as a node.
+            Assert.Equal({"Standard", "Formatting", "Text"}, Form.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
             Assert.Equal("", Form.RichTextBox1.Text)
         End Using
     End Sub
