@@ -1,5 +1,5 @@
 Public Class FormTests
-    ' Job 1: the main window opens as Program.Main opens it; its Load lists the embedded .xml
+    ' The main window opens as Program.Main opens it; its Load lists the embedded .xml
     ' files without their prefix and hands the tree the four images of Form1.resx.
     <Fact>
     Sub MainWindowOpensAndLists()
@@ -13,7 +13,7 @@ Public Class FormTests
         End Using
     End Sub
 
-    ' Job 2: picking a file builds its tree; picking the other one replaces it and empties the
+    ' Picking a file builds its tree; picking the other one replaces it and empties the
     ' attribute pane.
     <Fact>
     Sub PickingAFileBuildsItsTree()
@@ -47,7 +47,7 @@ Public Class FormTests
         End Using
     End Sub
 
-    ' Job 4: selecting a node lists its element's attributes, one name=value a line.
+    ' Selecting a node lists its element's attributes, one name=value a line.
     <Fact>
     Sub SelectingANodeShowsItsAttributes()
         Using Form As New Form1
@@ -58,7 +58,7 @@ Public Class FormTests
         End Using
     End Sub
 
-    ' Job 5: a renamed node keeps its element.
+    ' A renamed node keeps its element.
     <Fact>
     Sub RenamedNodeKeepsItsElement()
         Using Form As New Form1
